@@ -33,7 +33,7 @@ Namespace Global.System.Data.OleDb
             Me.parametros = parametros
         End Sub
 
-        ' SQLite fills ? markers in order only from parameters that have no name.
+        ' The name is dropped: the parameter fills the next ? marker, as with OLE DB.
         Public Sub AddWithValue(parameterName As String, value As Object)
             parametros.Add(New SqliteParameter With {.Value = value})
         End Sub
