@@ -1,12 +1,6 @@
 Public Class CadastroTests
     Inherits Tela
 
-    Private Function Abrir() As frmPrincipal
-        Dim principal As New frmPrincipal
-        principal.Show()
-        Return principal
-    End Function
-
     Private Shared Function Ids(principal As frmPrincipal) As Long()
         Return principal.dgvDados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CLng(r.Cells(0).Value)).ToArray()
     End Function

@@ -23,8 +23,7 @@ Public Class ProgramaTests
 
     <Fact>
     Public Sub CalculoDeVisitasSomaIdaEVoltaPorKmMaisAVisita()
-        Dim principal As New frmPrincipal
-        principal.Show()
+        Dim principal = Abrir()
         principal.CálculoDeVisitasToolStripMenuItem.PerformClick()
         Dim calc = Aberta(Of frmCalcVisitas)()
         calc.txtDistanciaPercorrida.Text = "10"
@@ -47,8 +46,7 @@ Public Class ProgramaTests
 
     <Fact>
     Public Sub SobreAbreAJanelaDoPrograma()
-        Dim principal As New frmPrincipal
-        principal.Show()
+        Dim principal = Abrir()
         principal.ToolStripButton1.PerformClick()
         Dim sobre = Aberta(Of frmSobre)()
         Assert.Equal("Sobre", sobre.Text)

@@ -50,6 +50,12 @@ Public MustInherit Class Tela
         Return textos
     End Function
 
+    Protected Function Abrir() As frmPrincipal
+        Dim principal As New frmPrincipal
+        principal.Show()
+        Return principal
+    End Function
+
     Protected Function Aberta(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).SingleOrDefault()
     End Function
