@@ -10,14 +10,18 @@ Public Class frmCalcVisitas
     ''' </summary>
     Private Sub txtValorVisita_Leave(sender As Object, e As EventArgs) Handles txtValorVisita.Leave
         Dim totaldistancia As Decimal
-        totaldistancia = CDec(txtDistanciaPercorrida.Text) * 2
+        If IsNumeric(txtDistanciaPercorrida.Text) Then
+            totaldistancia = CDec(txtDistanciaPercorrida.Text) * 2
 
-        txtTotalDistancia.Text = totaldistancia
+            txtTotalDistancia.Text = totaldistancia
+        Else
+            txtTotalDistancia.Text = ""
+        End If
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnCalcular.Click
 
-        If txtDistanciaPercorrida.Text <> "" And txtValorKm.Text <> "" And txtValorVisita.Text <> "" Then
+        If IsNumeric(txtDistanciaPercorrida.Text) And IsNumeric(txtValorKm.Text) And IsNumeric(txtValorVisita.Text) Then
 
 
             Dim DISTANCIA As Decimal = txtDistanciaPercorrida.Text

@@ -1,6 +1,10 @@
 Imports System.Data.OleDb
 
 Public Class frmPrincipal
+    ' Code of the client picked in the grid. Alterar and Excluir match this one, so editing the
+    ' code field changes the picked client's code and never picks another client.
+    Private codigoSelecionado As Object
+
     ''' <summary>
     ''' The grid loads first, and the edit fields stay disabled until Novo or a grid click.
     ''' </summary>
@@ -18,6 +22,7 @@ Public Class frmPrincipal
         txtNome.Text = ""
         txtDiaVenc.Text = ""
         cbSituacao.Text = ""
+        codigoSelecionado = Nothing
     End Sub
 
     Sub HabilitarCampos()
@@ -101,6 +106,8 @@ Public Class frmPrincipal
     End Sub
 
     Private Sub dgvDados_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDados.CellClick
+        ' A header click on an empty grid leaves no current row to read.
+        If dgvDados.CurrentRow Is Nothing Then Exit Sub
         btnAlterar.Enabled = True
         btnExcluir.Enabled = True
         btnCancelar.Enabled = True
@@ -108,6 +115,7 @@ Public Class frmPrincipal
         ' These cell indexes rely on the same column order as FormatarDG. CPF and CNPJ go through
         ' ToString, which turns a database null into an empty string.
         txtCodigo.Text = dgvDados.CurrentRow.Cells(0).Value
+        codigoSelecionado = dgvDados.CurrentRow.Cells(0).Value
         txtRazaoSocial.Text = dgvDados.CurrentRow.Cells(1).Value
         mtbCpf.Text = dgvDados.CurrentRow.Cells(2).Value.ToString
         cbSituacao.Text = dgvDados.CurrentRow.Cells(11).Value
@@ -156,9 +164,8 @@ Public Class frmPrincipal
         If txtRazaoSocial.Text <> "" Then
             Try
                 Call abrir()
-                ' Both ID_FISICO markers take the same text box value, so the row updated is the
-                ' one whose code is in the box now, not necessarily the row picked in the grid.
-                ' The eight parameters bind in marker order.
+                ' The new code comes from the text box and the WHERE takes the code of the row
+                ' picked in the grid. The eight parameters bind in marker order.
                 Dim consulta As String = "UPDATE clientes SET ID_FISICO = ?, RAZAO_SOCIAL = ?, CPF = ?, SITUACAO = ?, CNPJ = ?, DIA_VENCTO = ?, NOME = ? WHERE ID_FISICO = ? "
                 Dim cmd As New OleDbCommand(consulta, con)
                 ' CInt throws on an empty or non-numeric code; the Catch shows the error, and the
@@ -170,7 +177,7 @@ Public Class frmPrincipal
                 cmd.Parameters.AddWithValue("@CNPJ", mtbCnpj.Text)
                 cmd.Parameters.AddWithValue("@DIA_VENCTO", txtDiaVenc.Text)
                 cmd.Parameters.AddWithValue("@NOME", txtNome.Text.ToUpper)
-                cmd.Parameters.AddWithValue("@ID_FISICO_ATUAL", CInt(txtCodigo.Text))
+                cmd.Parameters.AddWithValue("@ID_FISICO_ATUAL", codigoSelecionado)
                 cmd.ExecuteNonQuery()
                 MsgBox("Dados Alterados com Sucesso!!")
             Catch erro As Exception
@@ -192,14 +199,14 @@ Public Class frmPrincipal
     End Sub
 
     Private Sub btnExcluir_Click(sender As Object, e As EventArgs) Handles btnExcluir.Click
-        ' The delete matches the code currently in the box, not the grid selection.
+        ' The delete matches the code of the row picked in the grid, not the code in the box.
         If txtCodigo.Text <> "" Then
             If MessageBox.Show("Confirmar Exclusão?", "Excluir Registro", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 Try
                     Call abrir()
                     Dim consulta As String = "DELETE FROM clientes WHERE ID_FISICO = ? "
                     Dim cmd As New OleDbCommand(consulta, con)
-                    cmd.Parameters.AddWithValue("@ID_FISICO", txtCodigo.Text)
+                    cmd.Parameters.AddWithValue("@ID_FISICO", codigoSelecionado)
                     cmd.ExecuteNonQuery()
                     MsgBox("Dados Excluídos com Sucesso!!")
                 Catch erro As Exception

@@ -5,10 +5,16 @@ Public Class CadastroTests
         Return principal.dgvDados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CLng(r.Cells(0).Value)).ToArray()
     End Function
 
-    ' A click on a row makes it the current one and raises CellClick, as the mouse does.
+    ' A click on a row makes it the current one and raises CellClick, as the mouse does. Row -1 is
+    ' the header: .NET raises CellClick for it and Mono does not, so the form's handler is called.
     Private Shared Sub ClicarLinha(principal As frmPrincipal, linha As Integer)
+        Dim oculto = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        If linha < 0 Then
+            GetType(frmPrincipal).GetMethod("dgvDados_CellClick", oculto).Invoke(principal, {principal.dgvDados, New DataGridViewCellEventArgs(1, linha)})
+            Return
+        End If
         principal.dgvDados.CurrentCell = principal.dgvDados.Rows(linha).Cells(1)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(principal.dgvDados, {New DataGridViewCellEventArgs(1, linha)})
+        GetType(DataGridView).GetMethod("OnCellClick", oculto).Invoke(principal.dgvDados, {New DataGridViewCellEventArgs(1, linha)})
     End Sub
 
     <Fact>
@@ -47,6 +53,7 @@ Public Class CadastroTests
     <Fact>
     Public Sub CliqueNaLinhaPreencheEAlterarGrava()
         Cliente(3, "ACME", "Ativo", "MARIA", "12345678901", "12345678000199")
+        Cliente(4, "BETA", "Ativo", "PEDRO")
         Dim principal = Abrir()
         ClicarLinha(principal, 0)
         Assert.Equal({"3", "ACME", "12345678901", "12345678000199", "MARIA", "10", "Ativo"},
@@ -64,6 +71,12 @@ Public Class CadastroTests
         Assert.Equal("MARIA SILVA", Executar("SELECT NOME FROM clientes WHERE ID_FISICO = 3"))
 
         ClicarLinha(principal, 0)
+        principal.txtCodigo.Text = "9"
+        principal.txtNome.Text = "ana"
+        Assert.Equal({"Dados Alterados com Sucesso!!"}, Responder(AddressOf principal.btnAlterar.PerformClick))
+        Assert.Equal("9 ACME ANA|4 BETA PEDRO", Executar("SELECT GROUP_CONCAT(ID_FISICO || ' ' || RAZAO_SOCIAL || ' ' || NOME, '|') FROM (SELECT * FROM clientes ORDER BY RAZAO_SOCIAL)"))
+
+        ClicarLinha(principal, 0)
         principal.txtRazaoSocial.Text = ""
         Assert.Equal({"Selecione um registro para alterar!!"}, Responder(AddressOf principal.btnAlterar.PerformClick))
     End Sub
@@ -71,14 +84,15 @@ Public Class CadastroTests
     <Fact>
     Public Sub ExcluirPedeConfirmacao()
         Cliente(4, "ACME", "Ativo")
+        Cliente(5, "OUTRA", "Ativo")
         Dim principal = Abrir()
         ClicarLinha(principal, 0)
         Assert.Equal({"Confirmar Exclusão?"}, Responder(AddressOf principal.btnExcluir.PerformClick, DialogResult.No))
-        Assert.Equal(1L, Executar("SELECT COUNT(*) FROM clientes"))
+        Assert.Equal(2L, Executar("SELECT COUNT(*) FROM clientes"))
 
+        principal.txtCodigo.Text = "5"
         Assert.Equal({"Confirmar Exclusão?", "Dados Excluídos com Sucesso!!"}, Responder(AddressOf principal.btnExcluir.PerformClick, DialogResult.Yes))
-        Assert.Equal(0L, Executar("SELECT COUNT(*) FROM clientes"))
-        Cliente(5, "OUTRA", "Ativo")
+        Assert.Equal(5L, Executar("SELECT ID_FISICO FROM clientes"))
         principal.btnLimpar.PerformClick()
         ClicarLinha(principal, 0)
         principal.txtCodigo.Text = ""
@@ -102,6 +116,8 @@ Public Class CadastroTests
         Assert.Equal({4L}, Ids(principal))
         buscar(principal.rdbCodigo, "3")
         Assert.Empty(Ids(principal))
+        ClicarLinha(principal, -1)
+        Assert.False(principal.btnAlterar.Enabled)
         buscar(principal.rdbRazaoNome, "ALF")
         Assert.Equal({1L, 2L}, Ids(principal))
         buscar(principal.rdbCpfCnpj, "22222222000122")

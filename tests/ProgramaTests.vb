@@ -38,7 +38,14 @@ Public Class ProgramaTests
         calc.txtTotalOrcamento.Text = ""
         calc.txtValorKm.Text = ""
         Assert.Equal({"Preencha os campos"}, Responder(AddressOf calc.btnCalcular.PerformClick))
+        calc.txtValorKm.Text = "abc"
+        Assert.Equal({"Preencha os campos"}, Responder(AddressOf calc.btnCalcular.PerformClick))
         Assert.Equal("", calc.txtTotalOrcamento.Text)
+
+        calc.txtDistanciaPercorrida.Text = "dez"
+        calc.ActiveControl = calc.txtValorVisita
+        calc.ActiveControl = calc.btnCalcular
+        Assert.Equal("", calc.txtTotalDistancia.Text)
 
         calc.btnSair.PerformClick()
         Assert.Null(Aberta(Of frmCalcVisitas)())
