@@ -468,7 +468,6 @@ Partial Class frmPrincipal
     Friend WithEvents Label6 As Label
     Friend WithEvents txtDiaVenc As TextBox
     Friend WithEvents Label7 As Label
-    Friend WithEvents txtSituacao As TextBox
     Friend WithEvents Label8 As Label
     Friend WithEvents dgvDados As DataGridView
     Friend WithEvents btnNovo As Button

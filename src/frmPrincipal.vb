@@ -8,7 +8,7 @@ Public Class frmPrincipal
     ''' <summary>
     ''' The grid loads first, and the edit fields stay disabled until Novo or a grid click.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Listar()
         DesabilitarCampos()
     End Sub
