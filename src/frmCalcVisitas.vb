@@ -1,6 +1,6 @@
 Public Class frmCalcVisitas
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnSair.Click
+    Private Sub btnSair_Click(sender As Object, e As EventArgs) Handles btnSair.Click
         Me.Close()
     End Sub
 
@@ -19,7 +19,7 @@ Public Class frmCalcVisitas
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnCalcular.Click
+    Private Sub btnCalcular_Click(sender As Object, e As EventArgs) Handles btnCalcular.Click
 
         If IsNumeric(txtDistanciaPercorrida.Text) And IsNumeric(txtValorKm.Text) And IsNumeric(txtValorVisita.Text) Then
 
